@@ -320,22 +320,22 @@ Public Class Thuoc
     Private Sub BtTra_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles BtTra.Click
         ' Val returns 0 for empty or non-numeric text and reads only the leading number, so "12ab"
-        ' counts as 12. A zero result shows the message and updates no ruler.
-        If Val(KKT.Text) = 0 Then
+        ' counts as 12. A result of zero or below shows the message and updates no ruler.
+        If Val(KKT.Text) <= 0 Then
             MsgBox("Nhập lại số liệu")
         End If
 
-        If (Thuoc1.Checked = True) And (Val(KKT.Text) <> 0) Then
+        If (Thuoc1.Checked = True) And (Val(KKT.Text) > 0) Then
             ' CInt rounds half to even, so 1000.5 mm is looked up as 1000.
             TextT1.Text = TT1(CInt(Val(KKT.Text)))
         End If
-        If (Thuoc2.Checked = True) And (Val(KKT.Text) <> 0) Then
+        If (Thuoc2.Checked = True) And (Val(KKT.Text) > 0) Then
             TextT2.Text = TT2(CInt(Val(KKT.Text)))
         End If
-        If (Thuoc3.Checked = True) And (Val(KKT.Text) <> 0) Then
+        If (Thuoc3.Checked = True) And (Val(KKT.Text) > 0) Then
             TextT3.Text = TT3(CInt(Val(KKT.Text)))
         End If
-        If (Thuoc4.Checked = True) And (Val(KKT.Text) <> 0) Then
+        If (Thuoc4.Checked = True) And (Val(KKT.Text) > 0) Then
             TextT4.Text = TT4(CInt(Val(KKT.Text)))
         End If
     End Sub

@@ -398,8 +398,9 @@ Public Class Tim
 
     Private Sub KCH_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles KCH.TextChanged
         ' Val gives 0 for empty or non-numeric text, so this message appears whenever an edit
-        ' leaves no leading number, for example while the box is cleared before typing.
-        If (Val(KCH.Text) = 0) Then
+        ' leaves no leading number or a negative one, for example while the box is cleared before
+        ' typing.
+        If (Val(KCH.Text) <= 0) Then
             MsgBox("Nhập lại số liệu")
         End If
     End Sub

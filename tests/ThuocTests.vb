@@ -22,11 +22,14 @@ Public Class ThuocTests
     End Sub
 
     <Fact>
-    Sub Tinh_without_a_number_shows_the_message_and_changes_no_ruler()
+    Sub Tinh_without_a_positive_number_shows_the_message_and_changes_no_ruler()
         Dim f = My.Forms.Thuoc
         f.Thuoc1.Checked = True
         f.TextT1.Text = "..."
         f.KKT.Text = "abc"
+        Assert.Equal(1, MessagesWhile(Sub() f.BtTra.PerformClick()))
+        Assert.Equal("...", f.TextT1.Text)
+        f.KKT.Text = "-1000"
         Assert.Equal(1, MessagesWhile(Sub() f.BtTra.PerformClick()))
         Assert.Equal("...", f.TextT1.Text)
     End Sub

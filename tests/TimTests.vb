@@ -36,9 +36,10 @@ Public Class TimTests
     End Sub
 
     <Fact>
-    Sub Clearing_the_size_shows_the_message()
+    Sub Clearing_or_a_negative_size_shows_the_message()
         Assert.Equal(1, MessagesWhile(Sub() f.KCH.Text = ""))
         Assert.Equal(0, MessagesWhile(Sub() f.KCH.Text = "12"))
+        Assert.Equal(1, MessagesWhile(Sub() f.KCH.Text = "-25"))
     End Sub
 
     <Fact>
