@@ -1,16 +1,9 @@
-Imports System.Math
-
 Public Class Thuoc
-
-    Inherits System.Windows.Forms.Form
-#Region " Windows Form Designer generated code "
 
     'Main
     Public Shared Sub Main()
         Application.Run(My.Forms.Thuoc)
     End Sub
-
-#End Region
 
     ''' <summary>
     ''' Returns A / B with the fraction dropped. (A / B) Mod 1 is the fractional part, so the
