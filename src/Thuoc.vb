@@ -10,7 +10,7 @@ Public Class Thuoc
     ''' subtraction leaves the whole number of B-steps in A. For example, 1000 / 53.6625 = 18.63
     ''' gives 18. A negative quotient is truncated toward zero.
     ''' </summary>
-    Function Odd(ByRef A As Double, ByRef B As Double) As Integer
+    Function WholeSteps(ByRef A As Double, ByRef B As Double) As Integer
         Return CInt(A / B - A / B Mod 1)
     End Function
 
@@ -32,12 +32,12 @@ Public Class Thuoc
         ' Sub-section width is 429.3 / 32 = 13.415625 mm. Section width is 429.3 / 8 = 53.6625 mm.
         ld = S1Thuoc / (S1 * SS1)
         '----------tim quan san
-        T1 = Odd(A, lx) Mod S1 + 1
+        T1 = WholeSteps(A, lx) Mod S1 + 1
         ' Mod wraps any length longer than one ruler back to its start, and +1 makes both indexes
         ' 1-based. For A = 1000, the section is 18 Mod 8 + 1 = 3 and the sub-section is 74 Mod 32
         ' + 1 = 11, so the result is "Ly đạo-Quan quỉ - XẤU". The indexes stay in 1..8 and 1..32
         ' only when A is not negative.
-        T2 = Odd(A, ld) Mod (SS1 * S1) + 1
+        T2 = WholeSteps(A, ld) Mod (SS1 * S1) + 1
         '-----------tim ly san
         Select Case T1
             Case 1 : S1quan = "Tài đức"
@@ -109,8 +109,8 @@ Public Class Thuoc
         lx = S1Thuoc / S1
         ld = S1Thuoc / (S1 * SS1)
         '----------tim quan san
-        T1 = Odd(A, lx) Mod S1 + 1
-        T2 = Odd(A, ld) Mod (SS1 * S1) + 1
+        T1 = WholeSteps(A, lx) Mod S1 + 1
+        T2 = WholeSteps(A, ld) Mod (SS1 * S1) + 1
         '-----------tim ly san
         Select Case T1
             Case 1 : S1quan = "ĐINH"
@@ -194,8 +194,8 @@ Public Class Thuoc
         lx = S1Thuoc / S1
         ld = S1Thuoc / (S1 * SS1)
         '----------tim quan san
-        T1 = Odd(A, lx) Mod S1 + 1
-        T2 = Odd(A, ld) Mod (SS1 * S1) + 1
+        T1 = WholeSteps(A, lx) Mod S1 + 1
+        T2 = WholeSteps(A, ld) Mod (SS1 * S1) + 1
         '-----------tim ly san
         Select Case T1
             Case 1 : S1quan = "Quí nhân"
@@ -275,8 +275,8 @@ Public Class Thuoc
         lx = S1Thuoc / S1
         ld = S1Thuoc / (S1 * SS1)
         '----------tim quan san
-        T1 = Odd(A, lx) Mod S1 + 1
-        T2 = Odd(A, ld) Mod (SS1 * S1) + 1
+        T1 = WholeSteps(A, lx) Mod S1 + 1
+        T2 = WholeSteps(A, ld) Mod (SS1 * S1) + 1
         '-----------tim ly san
         Select Case T1
             Case 1 : S1quan = "TÀI"

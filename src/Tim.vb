@@ -3,10 +3,10 @@
 ''' size and each checked ruler's reading.
 ''' </summary>
 Public Class Tim
-    Public Function Odd(ByRef A As Double, ByRef B As Double) As Integer
+    Public Function WholeSteps(ByRef A As Double, ByRef B As Double) As Integer
         ' Whole number of B-length steps in A, truncated toward zero. For A = 1000 and B =
         ' 53.6625, A / B = 18.635, so the result is 18.
-        Odd = (A / B) - ((A / B) Mod 1)
+        WholeSteps = (A / B) - ((A / B) Mod 1)
     End Function
 
     ''' <summary>
@@ -23,8 +23,8 @@ Public Class Tim
         Dim CLe As String
         NHon = 8 : NLe = 4
         KHon = TThuoc / NHon : KLe = TThuoc / (NHon * NLe)
-        SoHon = (Odd(A, KHon) Mod NHon) + 1
-        SoLe = (Odd(A, KLe) Mod (NLe * NHon)) + 1
+        SoHon = (WholeSteps(A, KHon) Mod NHon) + 1
+        SoLe = (WholeSteps(A, KLe) Mod (NLe * NHon)) + 1
 
         Select Case SoHon
             Case 1 : CHon = "Tài đức"
@@ -96,8 +96,8 @@ Public Class Tim
         Dim CLe As String
         NHon = 10 : NLe = 4
         KHon = TThuoc / NHon : KLe = TThuoc / (NHon * NLe)
-        SoHon = (Odd(A, KHon) Mod NHon) + 1
-        SoLe = (Odd(A, KLe) Mod (NLe * NHon)) + 1
+        SoHon = (WholeSteps(A, KHon) Mod NHon) + 1
+        SoLe = (WholeSteps(A, KLe) Mod (NLe * NHon)) + 1
 
         Select Case SoHon
             Case 1 : CHon = "ĐINH"
@@ -177,8 +177,8 @@ Public Class Tim
         Dim CLe As String
         NHon = 8 : NLe = 5
         KHon = TThuoc / NHon : KLe = TThuoc / (NHon * NLe)
-        SoHon = (Odd(A, KHon) Mod NHon) + 1
-        SoLe = (Odd(A, KLe) Mod (NLe * NHon)) + 1
+        SoHon = (WholeSteps(A, KHon) Mod NHon) + 1
+        SoLe = (WholeSteps(A, KLe) Mod (NLe * NHon)) + 1
 
         Select Case SoHon
             Case 1 : CHon = "Quí nhân"
@@ -256,8 +256,8 @@ Public Class Tim
         Dim CLe As String
         NHon = 8 : NLe = 1
         KHon = TThuoc / NHon : KLe = TThuoc / (NHon * NLe)
-        SoHon = (Odd(A, KHon) Mod NHon) + 1
-        SoLe = (Odd(A, KLe) Mod (NLe * NHon)) + 1
+        SoHon = (WholeSteps(A, KHon) Mod NHon) + 1
+        SoLe = (WholeSteps(A, KLe) Mod (NLe * NHon)) + 1
 
         Select Case SoHon
             Case 1 : CHon = "TÀI"
